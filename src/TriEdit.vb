@@ -232,7 +232,7 @@ Public Class TriEdit
 
             ' Errors are shown, not thrown, so the buffer keeps whatever was drawn before the
             ' failure.
-            MsgBox(ex.Message, My.Resources.EC_EDIT_ERR)
+            MsgBox(ex.Message, , My.Resources.EC_EDIT_ERR)
 
         End Try
 

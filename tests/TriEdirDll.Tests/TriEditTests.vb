@@ -17,4 +17,14 @@ Public Class TriEditTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Draw_ShowsAnErrorInADialogTitledEC_EDIT_ERR_AndDoesNotThrow()
+        Using h As New Host
+            Dim m = TestModel.Grid(2, 2)
+            m.Tri(1, 2) = 99
+            Dim titles = Host.Dialogs(Sub() m.Load(h.Editor))
+            Assert.Equal({TriEdirDll.My.Resources.EC_EDIT_ERR}, titles)
+        End Using
+    End Sub
+
 End Class
