@@ -74,7 +74,7 @@ Public Class Host
 
     Public ReadOnly Form As New Form
     Public ReadOnly Editor As New TriEdit
-    Public Tracked As PointF
+    Public TrackedText As String()
     Public Messages As New List(Of String)
 
     Public Sub New()
@@ -82,7 +82,7 @@ Public Class Host
         Editor.Dock = DockStyle.Fill
         Editor.Enabled = True
         Form.Controls.Add(Editor)
-        AddHandler Editor.TrackChange, Sub(e, n) Tracked = New PointF(CSng(e), CSng(n))
+        AddHandler Editor.TrackChange, Sub(e, n) TrackedText = {e, n}
         AddHandler Editor.MessageChange, Sub(m) Messages.Add(m)
         Form.Show()
         Application.DoEvents()
@@ -103,7 +103,7 @@ Public Class Host
     ''' </summary>
     Public Function Track(ByVal x As Integer, ByVal y As Integer) As PointF
         Mouse("Move", x, y, MouseButtons.None)
-        Return Tracked
+        Return New PointF(CSng(TrackedText(0)), CSng(TrackedText(1)))
     End Function
 
     ''' <summary>

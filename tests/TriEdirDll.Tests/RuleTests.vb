@@ -1,0 +1,76 @@
+''' <summary>
+''' The rules of Lib_Dll and ERRORS that the jobs rest on.
+''' </summary>
+Public Class RuleTests
+
+    <Fact>
+    Public Sub LineThroughTri_CountsALineCrossingOrInsideButNotOneThatMisses()
+        ' The triangle (0, 0) (10, 0) (0, 10).
+        Assert.True(LineThroughTri(0, 0, 10, 0, 0, 10, -5, 2, 15, 2))
+        Assert.True(LineThroughTri(0, 0, 10, 0, 0, 10, 1, 1, 2, 3))
+        Assert.False(LineThroughTri(0, 0, 10, 0, 0, 10, 8, 8, 9, 6))
+    End Sub
+
+    <Fact>
+    Public Sub FindTri32_WalksToTheTriangleHoldingThePointAndGivesNoneOutside()
+        Dim m = TestModel.Grid(2, 2)
+        Dim found As Long, edge As Integer
+        findTri32(7, 2, m.X, m.Y, m.Tri, m.Adj, m.NumTris, found, edge)
+        Assert.Equal(1L, found)
+        found = 0
+        findTri32(25, 5, m.X, m.Y, m.Tri, m.Adj, m.NumTris, found, edge)
+        Assert.Equal(0L, found)
+    End Sub
+
+    <Fact>
+    Public Sub SwapOverTriangles32_RefusesAPairWhoseSwapWouldOverlap()
+        ' The line between the corners opposite the common side passes beyond its end.
+        Dim m As New TestModel With {.X = {0, 0, 10, 12, 14}, .Y = {0, 0, 3, 9, 1}, .NumCoords = 4}
+        m.SetTriangles(New List(Of Long()) From {New Long() {1, 2, 3}, New Long() {2, 1, 4}})
+        Dim before = m.Tri.Clone()
+        Dim ok As Boolean = True, pt1, pt2, pt3 As Long, pt4 As Object = Nothing
+        Assert.Single(Host.Dialogs(Sub() SwapOverTriangles32(1, 2, m.Tri, m.Adj, m.Con, m.X, m.Y, pt1, pt2, pt3, pt4, ok)))
+        Assert.False(ok)
+        Assert.Equal(before, m.Tri)
+    End Sub
+
+    <Fact>
+    Public Sub DrawContours_SavesSegmentsAtInterpolatedPlacesAndNoneInDeletedTriangles()
+        ' Heights 0, 1, 1.5 on triangle 1 and 0, 1.5, 0.5 on triangle 2, which is deleted.
+        Dim m = TestModel.Grid(1, 1)
+        m.Con(2) = 0
+        Dim coords(,) As Double = Nothing, count As Integer
+        DrawContours(Nothing, m.X, m.Y, m.Z, m.NumCoords, m.Tri, m.Adj, m.Con, m.NumTris, 0.5, Color.Red, 0, 0, True, coords, count)
+        Dim segments As New List(Of String)
+        For i = 1 To count
+            Dim a = String.Format("{0:0.000} {1:0.000} {2:0.0}", coords(0, i), coords(1, i), coords(2, i))
+            Dim b = String.Format("{0:0.000} {1:0.000} {2:0.0}", coords(3, i), coords(4, i), coords(5, i))
+            If a <> b Then segments.Add(If(a < b, a & " - " & b, b & " - " & a))
+        Next
+        segments.Sort()
+        Assert.Equal({"10.000 0.000 1.0 - 6.667 6.667 1.0", "3.333 3.333 0.5 - 5.000 0.000 0.5"}, segments)
+    End Sub
+
+    <Fact>
+    Public Sub SetScaleOrig_ShowsItsErrorWhenTheViewHasNoSize()
+        Using bmp As New Bitmap(10, 10), gr = Graphics.FromImage(bmp), pic As New Panel With {.Size = New Size(0, 0)}
+            Dim trans As Drawing2D.Matrix = Nothing
+            Assert.Equal({"Error in Set Scale"}, Host.Dialogs(Sub() setScaleOrig(gr, pic, trans, 0, 10, 10, 0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlobalErrortrap_GivesNothingWithoutAnErrorAndShowsAnErrorGivingTwo()
+        Dim result As Short = -1
+        Err.Clear()
+        Assert.Empty(Host.Dialogs(Sub() result = globalErrortrap("Draw")))
+        Assert.Equal(0S, result)
+        Try
+            Err.Raise(13)
+        Catch
+            Assert.Equal({"Error in Draw"}, Host.Dialogs(Sub() result = globalErrortrap("Draw")))
+        End Try
+        Assert.Equal(2S, result)
+    End Sub
+
+End Class
