@@ -93,9 +93,16 @@ Public Class Host
         raise.Invoke(Editor.pic, {New MouseEventArgs(button, 1, x, y, 0)})
     End Sub
 
-    Public Sub Click(ByVal x As Integer, ByVal y As Integer)
-        Mouse("Down", x, y)
-        Mouse("Up", x, y)
+    ''' <summary>
+    ''' Picks a toolbar mode, then clicks at a, moves to b and clicks there.
+    ''' </summary>
+    Public Sub TwoClicks(ByVal mode As ToolStripButton, ByVal a As Point, ByVal b As Point)
+        mode.PerformClick()
+        Mouse("Down", a.X, a.Y)
+        Mouse("Up", a.X, a.Y)
+        Mouse("Move", b.X, b.Y, MouseButtons.None)
+        Mouse("Down", b.X, b.Y)
+        Mouse("Up", b.X, b.Y)
     End Sub
 
     ''' <summary>

@@ -76,10 +76,7 @@ Public Class TriEditTests
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
             Dim a = h.Pixel(2, 2), b = h.Pixel(8, 6)
-            h.Editor.ToolStripZoom.PerformClick()
-            h.Click(a.X, a.Y)
-            h.Mouse("Move", b.X, b.Y, MouseButtons.None)
-            h.Click(b.X, b.Y)
+            h.TwoClicks(h.Editor.ToolStripZoom, a, b)
             Dim centre = h.Track(h.Editor.pic.Width \ 2, h.Editor.pic.Height \ 2)
             Assert.InRange(centre.X, 4.8, 5.2)
             Assert.InRange(centre.Y, 3.8, 4.2)
@@ -139,10 +136,7 @@ Public Class TriEditTests
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
             Dim a = h.Pixel(2, 6), b = h.Pixel(7, 3)
-            h.Editor.ToolStripButton1.PerformClick()
-            h.Click(a.X, a.Y)
-            h.Mouse("Move", b.X, b.Y, MouseButtons.None)
-            h.Click(b.X, b.Y)
+            h.TwoClicks(h.Editor.ToolStripButton1, a, b)
             Dim model = h.Editor.Return_Model()
             For t = 1 To 8
                 Assert.Equal(If(t <= 2, 0, -1), model.Con(t))
@@ -158,9 +152,7 @@ Public Class TriEditTests
             m.Con(1) = 0 : m.Layers(1) = 0 : m.Con(2) = 0 : m.Layers(2) = 0
             m.Load(h.Editor)
             Dim a = h.Pixel(1, 5), b = h.Pixel(3, 8)
-            h.Editor.unDeleteButton.PerformClick()
-            h.Click(a.X, a.Y)
-            h.Click(b.X, b.Y)
+            h.TwoClicks(h.Editor.unDeleteButton, a, b)
             Dim model = h.Editor.Return_Model()
             Assert.Equal({0, -1, -1}, {model.Con(1), model.Con(2), model.Con(3)})
             Assert.Equal({0, 1, 1}, {model.layers(1), model.layers(2), model.layers(3)})
