@@ -106,6 +106,16 @@ Public Class Host
     End Sub
 
     ''' <summary>
+    ''' Picks a toolbar mode, then presses the left button at a, drags to b and releases there.
+    ''' </summary>
+    Public Sub Drag(ByVal mode As ToolStripButton, ByVal a As Point, ByVal b As Point)
+        mode.PerformClick()
+        Mouse("Down", a.X, a.Y)
+        Mouse("Move", b.X, b.Y)
+        Mouse("Up", b.X, b.Y)
+    End Sub
+
+    ''' <summary>
     ''' The model point that TrackChange reports for a pixel of the panel.
     ''' </summary>
     Public Function Track(ByVal x As Integer, ByVal y As Integer) As PointF

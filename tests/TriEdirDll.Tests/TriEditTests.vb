@@ -53,11 +53,12 @@ Public Class TriEditTests
             ' The view holds 20 units and a margin of 2.25 on each side in the shorter side.
             Dim scale = Math.Min(w, ht) / 24.5
             Dim px = w \ 2 + 60, py = ht \ 2 + 30
+            Dim expected = {10 + (px - w / 2) / scale, 10 - (py - ht / 2) / scale}
             h.Track(px, py)
-            Assert.Matches("^\d+\.\d{3}$", h.TrackedText(0))
-            Assert.Matches("^\d+\.\d{3}$", h.TrackedText(1))
-            Assert.InRange(CDbl(h.TrackedText(0)), 10 + (px - w / 2) / scale - 0.01, 10 + (px - w / 2) / scale + 0.01)
-            Assert.InRange(CDbl(h.TrackedText(1)), 10 - (py - ht / 2) / scale - 0.01, 10 - (py - ht / 2) / scale + 0.01)
+            For i = 0 To 1
+                Assert.Matches("^\d+\.\d{3}$", h.TrackedText(i))
+                Assert.InRange(CDbl(h.TrackedText(i)), expected(i) - 0.01, expected(i) + 0.01)
+            Next
         End Using
     End Sub
 
@@ -106,10 +107,7 @@ Public Class TriEditTests
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
             Dim pressed = h.Track(150, 100)
-            h.Editor.ToolStripPan.PerformClick()
-            h.Mouse("Down", 150, 100)
-            h.Mouse("Move", 190, 160)
-            h.Mouse("Up", 190, 160)
+            h.Drag(h.Editor.ToolStripPan, New Point(150, 100), New Point(190, 160))
             Dim now = h.Track(190, 160)
             Assert.InRange(now.X, pressed.X - 0.01, pressed.X + 0.01)
             Assert.InRange(now.Y, pressed.Y - 0.01, pressed.Y + 0.01)
@@ -121,9 +119,7 @@ Public Class TriEditTests
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
             Dim whole = h.Track(100, 100)
-            h.Editor.ToolStripPan.PerformClick()
-            h.Mouse("Down", 150, 100)
-            h.Mouse("Move", 250, 150)
+            h.Drag(h.Editor.ToolStripPan, New Point(150, 100), New Point(250, 150))
             h.Editor.ToolStripExtent.PerformClick()
             Assert.Equal(whole, h.Track(100, 100))
             Assert.True(h.Editor.SelectButton.Checked)
@@ -165,9 +161,7 @@ Public Class TriEditTests
             ' The middle cell of a 3 by 3 grid: triangles 9 and 10, with a neighbour on every side.
             TestModel.Grid(3, 3).Load(h.Editor)
             Dim a = h.Pixel(17, 12), b = h.Pixel(12, 17)
-            h.Editor.SwapButton.PerformClick()
-            h.Mouse("Down", a.X, a.Y)
-            h.Mouse("Up", b.X, b.Y)
+            h.Drag(h.Editor.SwapButton, a, b)
             Dim model = h.Editor.Return_Model()
             ' The diagonal from point 6 to point 11 becomes the one from point 7 to point 10.
             For t = 9 To 10
@@ -194,9 +188,7 @@ Public Class TriEditTests
             m.Load(h.Editor)
             Dim before = m.Tri.Clone(), adjBefore = m.Adj.Clone()
             Dim a = h.Pixel(7, 2), b = h.Pixel(12, 17)
-            h.Editor.SwapButton.PerformClick()
-            h.Mouse("Down", a.X, a.Y)
-            Assert.Single(Host.Dialogs(Sub() h.Mouse("Up", b.X, b.Y)))
+            Assert.Single(Host.Dialogs(Sub() h.Drag(h.Editor.SwapButton, a, b)))
             Dim model = h.Editor.Return_Model()
             Assert.Equal(before, model.tri)
             Assert.Equal(adjBefore, model.adj)
