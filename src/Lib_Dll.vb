@@ -865,7 +865,7 @@ trap:
             'substitute into one of the line equations to get the y coordinate
             IPY = M1 * IPX + C1
         End If
-        ' FNinBox with False shrinks each box by 0.0009, so a crossing at or very near a segment
+        ' FNinBox with False rejects a point within 0.0009 of either end, so a crossing at or very near a segment
         ' end is not counted as found.
         If FNinBox(X1, Y1, X2, Y2, IPX, IPY, False) And FNinBox(X3, Y3, X4, Y4, IPX, IPY, False) Then
             Found = True
@@ -996,14 +996,14 @@ trap:
             yhi = fy2
             ylo = fy1
         End If
-        ' A nonzero errOver widens the box by 0.0009 on each side, and zero shrinks it by the same
-        ' amount. When shrunk, a point within 0.0009 of an end is rejected, and a segment under
-        ' 0.0018 wide in x or in y accepts no point at all.
+        ' A nonzero errOver widens the box by 0.0009 on each side. Zero keeps the widened box but
+        ' rejects a point within 0.0009 of either end in both x and y, so a vertical or
+        ' horizontal segment still accepts a point between its ends.
         If errOver Then
             R = ix >= xlo - 0.0009 And ix <= xhi + 0.0009 And (iy >= ylo - 0.0009 And iy <= yhi + 0.0009)
         Else
-            R = ix >= xlo + 0.0009 And ix <= xhi - 0.0009 And (iy >= ylo + 0.0009 _
-            And iy <= yhi - 0.0009)
+            R = ix >= xlo - 0.0009 And ix <= xhi + 0.0009 And (iy >= ylo - 0.0009 And iy <= yhi + 0.0009) _
+            And (Abs(ix - fx1) > 0.0009 Or Abs(iy - fy1) > 0.0009) And (Abs(ix - fx2) > 0.0009 Or Abs(iy - fy2) > 0.0009)
         End If
         FNinBox = R
     End Function

@@ -23,15 +23,29 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub SwapOverTriangles32_RefusesAPairWhoseSwapWouldOverlap()
-        ' The line between the corners opposite the common side passes beyond its end.
-        Dim m As New TestModel With {.X = {0, 0, 10, 12, 14}, .Y = {0, 0, 3, 9, 1}, .NumCoords = 4}
-        m.SetTriangles(New List(Of Long()) From {New Long() {1, 2, 3}, New Long() {2, 1, 4}})
-        Dim before = m.Tri.Clone()
-        Dim ok As Boolean = True, pt1, pt2, pt3 As Long, pt4 As Object = Nothing
-        Assert.Single(Host.Dialogs(Sub() SwapOverTriangles32(1, 2, m.Tri, m.Adj, m.Con, m.X, m.Y, pt1, pt2, pt3, pt4, ok)))
-        Assert.False(ok)
-        Assert.Equal(before, m.Tri)
+    Public Sub SwapOverTriangles32_SwapsAcrossAnAxisAlignedSideAndRefusesAPairWhoseSwapWouldOverlap()
+        Dim ok As Boolean, pt1, pt2, pt3 As Long, pt4 As Object = Nothing
+        ' Across the vertical side 2-5 (triangles 1 and 4), then the horizontal side 4-5 (2 and 5).
+        Dim grid = TestModel.Grid(2, 2)
+        For Each pair In {({1L, 4L, 1L, 6L}), ({2L, 5L, 1L, 8L})}
+            Assert.Empty(Host.Dialogs(Sub() SwapOverTriangles32(pair(0), pair(1), grid.Tri, grid.Adj, grid.Con, grid.X, grid.Y, pt1, pt2, pt3, pt4, ok)))
+            Assert.True(ok)
+            For Each t In {pair(0), pair(1)}
+                Dim corners = {grid.Tri(1, t), grid.Tri(2, t), grid.Tri(3, t)}
+                Assert.Contains(pair(2), corners)
+                Assert.Contains(pair(3), corners)
+            Next
+        Next
+        ' The line between the corners opposite the common side passes beyond its end, then through it.
+        For Each xs In {New Double() {0, 0, 10, 12, 14}, New Double() {0, 0, 10, 10, 10}}
+            Dim m As New TestModel With {.X = xs, .Y = {0, 0, 3, 9, 1}, .NumCoords = 4}
+            m.SetTriangles(New List(Of Long()) From {New Long() {1, 2, 3}, New Long() {2, 1, 4}})
+            Dim before = m.Tri.Clone()
+            ok = True
+            Assert.Single(Host.Dialogs(Sub() SwapOverTriangles32(1, 2, m.Tri, m.Adj, m.Con, m.X, m.Y, pt1, pt2, pt3, pt4, ok)))
+            Assert.False(ok)
+            Assert.Equal(before, m.Tri)
+        Next
     End Sub
 
     <Fact>
