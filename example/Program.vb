@@ -40,14 +40,13 @@ Public Class ExampleForm
     End Sub
 
     ''' <summary>
-    ''' A 20 by 20 square cut into 8 anticlockwise triangles over 9 points of varying height, the
-    ''' middle point surveyed off the grid at (12, 8).
+    ''' A 20 by 20 square cut into 8 anticlockwise triangles over 9 points of varying height.
     ''' adj(k, t) is the triangle across the side from corner k to corner k Mod 3 + 1.
     ''' </summary>
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         MyBase.OnLoad(e)
-        Dim X() As Double = {0, 0, 10, 20, 0, 12, 20, 0, 10, 20}
-        Dim Y() As Double = {0, 0, 0, 0, 10, 8, 10, 20, 20, 20}
+        Dim X() As Double = {0, 0, 10, 20, 0, 10, 20, 0, 10, 20}
+        Dim Y() As Double = {0, 0, 0, 0, 10, 10, 10, 20, 20, 20}
         Dim Z() As Double = {0, 10.0, 11.2, 12.1, 10.6, 12.4, 11.5, 11.1, 12.0, 13.0}
         Dim corners(,) As Long = {{1, 2, 5}, {1, 5, 4}, {2, 3, 6}, {2, 6, 5}, {4, 5, 8}, {4, 8, 7}, {5, 6, 9}, {5, 9, 8}}
         Dim across(,) As Long = {{0, 4, 2}, {1, 5, 0}, {0, 0, 4}, {3, 7, 1}, {2, 8, 6}, {5, 0, 0}, {4, 0, 8}, {7, 0, 5}}
