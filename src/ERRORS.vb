@@ -262,9 +262,9 @@ Module ERRORS
 					interror = -1
 			End Select
 			sRet = MsgBox(dummy, MsgBoxStyle, MessageBoxTitle)
-			sRet = MsgBoxResult.Cancel
-			' Return codes are 2 for Cancel or Abort, 0 for Retry and 1 for Ignore, the same codes
-			' that fileerrors uses.
+			If sRet <> MsgBoxResult.Retry And sRet <> MsgBoxResult.Ignore Then sRet = MsgBoxResult.Cancel
+			' Return codes are 0 for Retry and 1 for Ignore, as in fileerrors, and 2 for Cancel,
+			' Abort or any other answer, such as OK.
 			Select Case sRet
 				Case MsgBoxResult.Cancel, MsgBoxResult.Abort
 					globalErrortrap = 2

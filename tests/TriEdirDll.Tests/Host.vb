@@ -155,14 +155,18 @@ Public Class Host
     End Sub
 
     ''' <summary>
-    ''' Runs action and closes every dialog that it opens; returns the dialogs' titles.
+    ''' Runs action and closes every dialog that it opens, or answers it with the button named
+    ''' answer; returns the dialogs' titles.
     ''' </summary>
-    Public Shared Function Dialogs(ByVal action As Action) As List(Of String)
+    Public Shared Function Dialogs(ByVal action As Action, Optional ByVal answer As String = Nothing) As List(Of String)
         Dim titles As New List(Of String)
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal Then titles.Add(f.Text) : f.Close()
+                                       If Not f.Modal Then Continue For
+                                       titles.Add(f.Text)
+                                       Dim button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+                                       If button Is Nothing Then f.Close() Else button.PerformClick()
                                    Next
                                End Sub
         timer.Start()

@@ -74,7 +74,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub GlobalErrortrap_GivesNothingWithoutAnErrorAndShowsAnErrorGivingTwo()
+    Public Sub GlobalErrortrap_GivesNothingWithoutAnErrorAndOtherwiseTheAnswerToItsDialog()
         Dim result As Short = -1
         Err.Clear()
         Assert.Empty(Host.Dialogs(Sub() result = globalErrortrap("Draw")))
@@ -85,6 +85,15 @@ Public Class RuleTests
             Assert.Equal({"Error in Draw"}, Host.Dialogs(Sub() result = globalErrortrap("Draw")))
         End Try
         Assert.Equal(2S, result)
+        ' Error 5 offers Abort, Retry and Ignore.
+        For Each answer In {"Retry", "Ignore"}
+            Try
+                Err.Raise(5)
+            Catch
+                Assert.Single(Host.Dialogs(Sub() result = globalErrortrap("Draw"), answer))
+            End Try
+            Assert.Equal(If(answer = "Retry", 0S, 1S), result)
+        Next
     End Sub
 
 End Class
