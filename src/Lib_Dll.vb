@@ -517,7 +517,6 @@ trap:
         Loop
         Exit Sub
 trap:
-        Resume
         MsgBox(Err.Description)
     End Sub
     ''' <summary>

@@ -202,6 +202,11 @@ Public Class TriEditTests
             m.Tri(1, 2) = 99
             Dim titles = Host.Dialogs(Sub() m.Load(h.Editor))
             Assert.Equal({Res.EC_EDIT_ERR}, titles)
+            ' A neighbour beyond the triangles fails while the contours are traced.
+            m = TestModel.Grid(2, 2)
+            m.Adj(3, 1) = 99
+            h.Editor.drawTheContours = True
+            Assert.Single(Host.Dialogs(Sub() m.Load(h.Editor)))
         End Using
     End Sub
 
