@@ -445,7 +445,7 @@ trap:
                                                                         pnt = -1
                                                                     End If
                                                                 Loop While pnt = 0
-                                                                If X(Tri(1, curTriNum)) <> nextX Or Y(Tri(1, curTriNum)) <> nextY Then
+                                                                If X(Tri(fnd, curTriNum)) <> nextX Or Y(Tri(fnd, curTriNum)) <> nextY Then
                                                                     nextNode = fnd
                                                                     nextSide = 0
                                                                     found = -1
@@ -481,7 +481,7 @@ trap:
                                 ' which stops a contour from being traced round a second time.
                                 If curTriNum > 0 Then
                                     If doneTri(curTriNum) Then
-                                        curTriNum = 0
+                                        curTriNum = 0 : nextSide = 0 : nextNode = 0
                                     End If
                                 End If
                                 If Not ((nextNode > 0 Or nextSide > 0) And curTriNum > 0) And Not reversed Then
@@ -502,6 +502,9 @@ trap:
                                         curX = firstX
                                         curY = firstY
                                         curZ = firstZ
+                                        ' The way back can only close where the first way
+                                        ' stopped, so that point becomes the one to close on.
+                                        firstX = nextX : firstY = nextY
                                         lastDist = 0
                                     End If
                                 End If

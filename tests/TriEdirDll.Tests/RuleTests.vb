@@ -48,21 +48,41 @@ Public Class RuleTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' The segments that DrawContours saves for m at every 0.5, in the order it traces them.
+    ''' </summary>
+    Private Shared Function Saved(ByVal m As TestModel) As List(Of String)
+        Dim coords(,) As Double = Nothing, count As Integer
+        DrawContours(Nothing, m.X, m.Y, m.Z, m.NumCoords, m.Tri, m.Adj, m.Con, m.NumTris, 0.5, Color.Red, 0, 0, True, coords, count)
+        Return Enumerable.Range(1, count).Select(Function(i) String.Format("{0:0.###},{1:0.###}-{2:0.###},{3:0.###}", coords(0, i), coords(1, i), coords(3, i), coords(4, i))).ToList()
+    End Function
+
+    ''' <summary>
+    ''' The segments drawn for m, each once, ends in order, without those of zero length.
+    ''' </summary>
+    Private Shared Function Drawn(ByVal m As TestModel) As List(Of String)
+        Dim ends = From segment In Saved(m) Select pair = segment.Split("-"c) Where pair(0) <> pair(1)
+        Return (From pair In ends Select String.Join("-", pair.OrderBy(Function(e) e))).Distinct().OrderBy(Function(e) e).ToList()
+    End Function
+
     <Fact>
-    Public Sub DrawContours_SavesSegmentsAtInterpolatedPlacesAndNoneInDeletedTriangles()
+    Public Sub DrawContours_SavesSegmentsAtInterpolatedPlacesNoneInDeletedTrianglesAndTracesEachContourOnToBothEnds()
         ' Heights 0, 1, 1.5 on triangle 1 and 0, 1.5, 0.5 on triangle 2, which is deleted.
         Dim m = TestModel.Grid(1, 1)
         m.Con(2) = 0
-        Dim coords(,) As Double = Nothing, count As Integer
-        DrawContours(Nothing, m.X, m.Y, m.Z, m.NumCoords, m.Tri, m.Adj, m.Con, m.NumTris, 0.5, Color.Red, 0, 0, True, coords, count)
-        Dim segments As New List(Of String)
-        For i = 1 To count
-            Dim a = String.Format("{0:0.000} {1:0.000} {2:0.0}", coords(0, i), coords(1, i), coords(2, i))
-            Dim b = String.Format("{0:0.000} {1:0.000} {2:0.0}", coords(3, i), coords(4, i), coords(5, i))
-            If a <> b Then segments.Add(If(a < b, a & " - " & b, b & " - " & a))
-        Next
-        segments.Sort()
-        Assert.Equal({"10.000 0.000 1.0 - 6.667 6.667 1.0", "3.333 3.333 0.5 - 5.000 0.000 0.5"}, segments)
+        Assert.Equal({"10,0-6.667,6.667", "3.333,3.333-5,0"}, Drawn(m))
+        ' Rising northward, level 0 runs along the south edge and on round the corner at (10, 0).
+        ' Level 0.5 is first met halfway: its trace goes west to the edge, then back from its first
+        ' point (a zero-length segment) and east to the other edge.
+        m = TestModel.Grid(2, 1)
+        For p = 1 To m.NumCoords : m.Z(p) = m.Y(p) / 10 : Next
+        Assert.Equal({"0,0-10,0", "10,0-20,0", "0,0-0,0", "10,5-5,5", "5,5-0,5", "10,5-10,5", "10,5-15,5", "15,5-20,5"}, Saved(m).Take(8))
+        ' Level 0.5 through the corners (0, 0), (10, 10), (10, 20) and (0, 20), level 1 through
+        ' (10, 0), (20, 10) and (20, 20). A trace that stops at a triangle already traced does not
+        ' upset the next one.
+        m = TestModel.Grid(2, 2)
+        m.Z = {0, 0.5, 1, 1.5, 0, 0.5, 1, 0.5, 0.5, 1}
+        Assert.Equal({"0,0-10,10", "0,20-10,20", "10,0-20,10", "10,10-10,20", "20,10-20,20"}, Drawn(m))
     End Sub
 
     <Fact>
