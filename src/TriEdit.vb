@@ -293,7 +293,7 @@ Public Class TriEdit
 
 
         P(0) = New PointF(e.X, e.Y)
-        Dim g As Graphics = pic.CreateGraphics     'for the pan or rect zoom
+        Dim g As Graphics                          'for the delete line
 
         pX1 = P(0).X            'pic x
         pY1 = P(0).Y
@@ -588,9 +588,14 @@ Public Class TriEdit
     Private Sub ReDrawVol(Optional ByVal Extents As Boolean = False)      'create triangle bitmap and fill with model
 
         Dim bmp As Bitmap
+        ' In zoom mode the zoom window may still hold the old buffer, and it disposes that itself.
+        If editMode <> EDIT_MODE.MODE_ZOOM AndAlso m_BufferBitmap IsNot Nothing Then m_BufferBitmap.Dispose()
         m_BufferBitmap = Nothing
         ' The buffer is sized to pic, so it has to be rebuilt whenever pic is resized.
-        bmp = New Bitmap(pic.Size.Width, pic.Size.Height, pic.CreateGraphics)
+        Dim picGraphics As Graphics = pic.CreateGraphics
+        bmp = New Bitmap(pic.Size.Width, pic.Size.Height, picGraphics)
+        picGraphics.Dispose()
+        If m_BufferGraphics IsNot Nothing Then m_BufferGraphics.Dispose()
         m_BufferGraphics = Graphics.FromImage(bmp)
         m_BufferGraphics.Clear(pic.BackColor)
 

@@ -103,14 +103,18 @@ Public Class TriEditTests
     End Sub
 
     <Fact>
-    Public Sub Pan_KeepsThePressedPointUnderTheCursor()
+    Public Sub Pan_KeepsThePressedPointUnderTheCursorAndReleasesTheBufferItReplaces()
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
+            Dim buffer = GetType(TriEdit).GetField("m_BufferBitmap", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim before As Bitmap = buffer.GetValue(h.Editor)
             Dim pressed = h.Track(150, 100)
             h.Drag(h.Editor.ToolStripPan, New Point(150, 100), New Point(190, 160))
             Dim now = h.Track(190, 160)
             Assert.InRange(now.X, pressed.X - 0.01, pressed.X + 0.01)
             Assert.InRange(now.Y, pressed.Y - 0.01, pressed.Y + 0.01)
+            ' A disposed bitmap has no size to give.
+            Assert.Throws(Of ArgumentException)(Function() before.Width)
         End Using
     End Sub
 
