@@ -146,7 +146,7 @@ trap:
     ByVal Y2 As Double, ByVal X3 As Double, ByVal Y3 As Double, _
     ByVal TriColour As Color, ByVal fillColour As Color, ByVal fillIt As Short)
 
-        Dim myPen As Pen = New Pen(Brushes.HotPink)
+        Dim myPen As Pen = New Pen(TriColour, 0.01)
         Dim x, y As Double
         x = 0
         y = 0
@@ -163,14 +163,16 @@ trap:
                     Dim drFillMode As Drawing2D.FillMode = Drawing2D.FillMode.Winding
                     Dim drGradientBrush As New SolidBrush(fillColour)
                     gr.FillPolygon(drGradientBrush, TrianglePoints, drFillMode)
+                    drGradientBrush.Dispose()
                 End If
             End If
-            gr.DrawLine(New Pen(TriColour, 0.01), CSng(X1), CSng(Y1), CSng(X2), CSng(Y2))
-            gr.DrawLine(New Pen(TriColour, 0.01), CSng(X2), CSng(Y2), CSng(X3), CSng(Y3))
-            gr.DrawLine(New Pen(TriColour, 0.01), CSng(X3), CSng(Y3), CSng(X1), CSng(Y1))
+            gr.DrawLine(myPen, CSng(X1), CSng(Y1), CSng(X2), CSng(Y2))
+            gr.DrawLine(myPen, CSng(X2), CSng(Y2), CSng(X3), CSng(Y3))
+            gr.DrawLine(myPen, CSng(X3), CSng(Y3), CSng(X1), CSng(Y1))
         Catch ex As Exception
             DisplayError(ex.Message, ex.TargetSite.Name, "")
         End Try
+        myPen.Dispose()
     End Sub
     ''' <summary>
     ''' Draws every contour at multiples of interval between the lowest and highest Z, or records
@@ -208,7 +210,7 @@ trap:
         Dim curTriNum As Short
         Dim doneTri(numTris) As Short
 
-        ContourPen = New Pen(colour)
+        ContourPen = New Pen(colour, 0.01)
         finished = True
         Dim count As Integer = 0
         On Error GoTo trap
@@ -348,7 +350,7 @@ trap:
                                     Else
                                         ' The pen width of 0.01 is measured after the Graphics
                                         ' transform, so it scales with the drawing.
-                                        gr.DrawLine(New Pen(colour, 0.01), CSng(curX), CSng(curY), CSng(nextX), CSng(nextY))
+                                        gr.DrawLine(ContourPen, CSng(curX), CSng(curY), CSng(nextX), CSng(nextY))
                                     End If
                                 End If
                                 curX = nextX : curY = nextY : curZ = nextZ
@@ -518,9 +520,11 @@ trap:
             levelToContour = levelToContour + interval
             finished = True
         Loop
+        ContourPen.Dispose()
         Exit Sub
 trap:
         MsgBox(Err.Description)
+        ContourPen.Dispose()
     End Sub
     ''' <summary>
     ''' Returns -1 when the level touches the triangle and 0 otherwise. A corner is flagged only

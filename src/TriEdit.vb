@@ -390,7 +390,9 @@ Public Class TriEdit
                 g.Dispose()
 
                 g = pic.CreateGraphics
-                g.DrawLine(New Pen(Color.Blue, 0.01), changeX, changeY, e.X, e.Y)
+                Dim linePen As New Pen(Color.Blue, 0.01)
+                g.DrawLine(linePen, changeX, changeY, e.X, e.Y)
+                linePen.Dispose()
                 g.Dispose()
             End If
         End If
@@ -510,7 +512,7 @@ Public Class TriEdit
 
     Private Sub pic_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic.Paint
 
-        If editMode = TriEdit.EDIT_MODE.MODE_ZOOM Then
+        If editMode = TriEdit.EDIT_MODE.MODE_ZOOM And m_BufferBitmap IsNot Nothing Then
 
             'draw the buffer to the window
             Dim g As Graphics = pic.CreateGraphics

@@ -19,8 +19,6 @@ Public Class ZoomWindow
         If mousedown = False Then
             If e.Button = MouseButtons.Left Then
                 mousedown = True
-                bufferBitmap = New Bitmap(pic.Size.Width, pic.Size.Height, pic.CreateGraphics)
-
                 ' Bitmap is a reference type, so this shares the caller's bmp rather than copying
                 ' it; Dispose later disposes that same object.
                 bufferBitmap = bmp
@@ -43,7 +41,6 @@ Public Class ZoomWindow
         If mousedown = False Then
             If e.Button = MouseButtons.Left Then
                 mousedown = True
-                bufferBitmap = New Bitmap(pic.Size.Width, pic.Size.Height, pic.CreateGraphics)
                 bufferBitmap = bmp
 
                 startX = e.X
@@ -118,10 +115,12 @@ Public Class ZoomWindow
         Dim g As Graphics = pic.CreateGraphics
 
         ' Corners are not normalized: dragging up or left gives X2 < X1 or Y2 < Y1.
-        g.DrawLine(New Pen(Color.Blue, 0.01), startX, startY, endX, startY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), endX, startY, endX, endY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), endX, endY, startX, endY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), startX, endY, startX, startY)
+        Dim bluePen As New Pen(Color.Blue, 0.01)
+        g.DrawLine(bluePen, startX, startY, endX, startY)
+        g.DrawLine(bluePen, endX, startY, endX, endY)
+        g.DrawLine(bluePen, endX, endY, startX, endY)
+        g.DrawLine(bluePen, startX, endY, startX, startY)
+        bluePen.Dispose()
         g.Dispose()
     End Sub
 
@@ -154,10 +153,12 @@ Public Class ZoomWindow
     Private Sub drawRect(ByVal pic As Panel)
         ' Draw the rectangle
         Dim g As Graphics = pic.CreateGraphics
-        g.DrawLine(New Pen(Color.Blue, 0.01), startX, startY, endX, startY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), endX, startY, endX, endY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), endX, endY, startX, endY)
-        g.DrawLine(New Pen(Color.Blue, 0.01), startX, endY, startX, startY)
+        Dim bluePen As New Pen(Color.Blue, 0.01)
+        g.DrawLine(bluePen, startX, startY, endX, startY)
+        g.DrawLine(bluePen, endX, startY, endX, endY)
+        g.DrawLine(bluePen, endX, endY, startX, endY)
+        g.DrawLine(bluePen, startX, endY, startX, startY)
+        bluePen.Dispose()
         g.Dispose()
     End Sub
     Public Sub Dispose(ByVal pic As Panel)
