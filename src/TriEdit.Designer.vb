@@ -24,7 +24,7 @@ Partial Class TriEdit
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TriEdit))
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.DeleteButton = New System.Windows.Forms.ToolStripButton
         Me.ToolStripExtent = New System.Windows.Forms.ToolStripButton
         Me.pic = New System.Windows.Forms.Panel
         Me.unDeleteButton = New System.Windows.Forms.ToolStripButton
@@ -42,14 +42,14 @@ Partial Class TriEdit
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripButton1
+        'DeleteButton
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(93, 22)
-        Me.ToolStripButton1.Text = "Delete Triangles"
+        Me.DeleteButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.DeleteButton.Image = CType(resources.GetObject("DeleteButton.Image"), System.Drawing.Image)
+        Me.DeleteButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.DeleteButton.Name = "DeleteButton"
+        Me.DeleteButton.Size = New System.Drawing.Size(93, 22)
+        Me.DeleteButton.Text = "Delete Triangles"
         '
         'ToolStripExtent
         '
@@ -118,7 +118,7 @@ Partial Class TriEdit
         'ToolStrip1
         '
         Me.ToolStrip1.Font = New System.Drawing.Font("Segoe UI", 8.25!)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectButton, Me.ToolStripZoom, Me.ToolStripRealtime, Me.ToolStripPan, Me.ToolStripExtent, Me.ToolStripSeparator1, Me.ToolStripButton1, Me.unDeleteButton, Me.SwapButton})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelectButton, Me.ToolStripZoom, Me.ToolStripRealtime, Me.ToolStripPan, Me.ToolStripExtent, Me.ToolStripSeparator1, Me.DeleteButton, Me.unDeleteButton, Me.SwapButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(670, 25)
@@ -152,7 +152,7 @@ Partial Class TriEdit
 
     End Sub
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteButton As System.Windows.Forms.ToolStripButton
 
     Friend WithEvents ToolStripExtent As System.Windows.Forms.ToolStripButton
     Friend WithEvents pic As System.Windows.Forms.Panel

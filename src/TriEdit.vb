@@ -550,7 +550,7 @@ Public Class TriEdit
         Me.ToolStripZoom.Checked = (newmode = TriEdit.EDIT_MODE.MODE_ZOOM)
         Me.ToolStripRealtime.Checked = (newmode = TriEdit.EDIT_MODE.MODE_REALTIME)
         Me.ToolStripPan.Checked = (newmode = TriEdit.EDIT_MODE.MODE_PAN)
-        Me.ToolStripButton1.Checked = (newmode = TriEdit.EDIT_MODE.MODE_DELETE)
+        Me.DeleteButton.Checked = (newmode = TriEdit.EDIT_MODE.MODE_DELETE)
         Me.unDeleteButton.Checked = (newmode = TriEdit.EDIT_MODE.MODE_UNDELETE)
         Me.SwapButton.Checked = (newmode = TriEdit.EDIT_MODE.MODE_SWAP)
 
@@ -568,7 +568,7 @@ Public Class TriEdit
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         SetMode(TriEdit.EDIT_MODE.MODE_DELETE)
 
     End Sub
@@ -687,7 +687,7 @@ Public Class TriEdit
         Me.SelectButton.Text = My.Resources.EC_Select
         ' These texts overwrite the designer's captions with localised resources, so they must
         ' stay after InitializeComponent.
-        Me.ToolStripButton1.Text = My.Resources.TRI_EDIT_DEL
+        Me.DeleteButton.Text = My.Resources.TRI_EDIT_DEL
         Me.unDeleteButton.Text = My.Resources.TRI_EDIT_UN
         Me.SwapButton.Text = My.Resources.TRI_EDIT_SWAP
         Me.Text = My.Resources.TRI_EDIT

@@ -65,7 +65,7 @@ Public Class TriEditTests
     <Fact>
     Public Sub MessageChange_GivesEachModeItsPromptAndSelectNone()
         Using h As New Host
-            For Each button In {h.Editor.ToolStripZoom, h.Editor.ToolStripPan, h.Editor.ToolStripRealtime, h.Editor.ToolStripButton1, h.Editor.unDeleteButton, h.Editor.SwapButton, h.Editor.SelectButton}
+            For Each button In {h.Editor.ToolStripZoom, h.Editor.ToolStripPan, h.Editor.ToolStripRealtime, h.Editor.DeleteButton, h.Editor.unDeleteButton, h.Editor.SwapButton, h.Editor.SelectButton}
                 button.PerformClick()
             Next
             Assert.Equal({Res.TRI_EDIT_P1, Res.TRI_EDIT_P2, Res.TRI_EDIT_P3, Res.TRI_EDIT_P4, Res.TRI_EDIT_P5, Res.TRI_EDIT_P6, ""}, h.Messages)
@@ -136,7 +136,7 @@ Public Class TriEditTests
         Using h As New Host
             TestModel.Grid(2, 2).Load(h.Editor)
             Dim a = h.Pixel(2, 6), b = h.Pixel(7, 3)
-            h.TwoClicks(h.Editor.ToolStripButton1, a, b)
+            h.TwoClicks(h.Editor.DeleteButton, a, b)
             Dim model = h.Editor.Return_Model()
             For t = 1 To 8
                 Assert.Equal(If(t <= 2, 0, -1), model.Con(t))
