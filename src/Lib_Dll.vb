@@ -147,9 +147,6 @@ trap:
     ByVal TriColour As Color, ByVal fillColour As Color, ByVal fillIt As Short)
 
         Dim myPen As Pen = New Pen(TriColour, 0.01)
-        Dim x, y As Double
-        x = 0
-        y = 0
         Try
             ' Any nonzero fillIt fills. The fill is drawn first so the outline goes over it.
             If fillIt <> OKonly Then
@@ -195,14 +192,12 @@ trap:
         Dim startVertex As Short
         Dim levelToContour, Nu As Double
         Dim reversed As Short
-        Dim lastDist As Double
         Dim startNode, startSide, startTri As Short
         Dim annoFormat As String = ""
         Dim pnt, found As Short
         Dim ContourPen As Pen
         Dim n, nodeIndex, fnd, originTri As Short
         Dim maxZ, minZ As Double
-        Dim finished As Boolean
         Dim AdjTri As Short
         Dim onNode(3) As Short
         Dim result As Short
@@ -211,8 +206,6 @@ trap:
         Dim doneTri(numTris) As Short
 
         ContourPen = New Pen(colour, 0.01)
-        finished = True
-        Dim count As Integer = 0
         On Error GoTo trap
         If SaveCoords Then
             ReDim Coords(5, 100)
@@ -222,7 +215,6 @@ trap:
         Dim firstX As Double = 0, firstY As Double = 0, firstZ As Double = 0
         Dim curX As Double = 0, curY As Double = 0, curZ As Double = 0
         Dim nextX As Double = 0, nextY As Double = 0, nextZ As Double = 0
-        Dim prevX As Double = 0, prevY As Double = 0
         If anno Then
             annoFormat = "0."
             ' One decimal place is added for each digit of the fractional part of interval. For
@@ -320,9 +312,8 @@ trap:
                                 curZ = FNHeightOnLine(X(Tri(startSide, curTriNum)), Y(Tri(startSide, curTriNum)), Z(Tri(startSide, curTriNum)), X(Tri(startSide Mod 3 + 1, curTriNum)), Y(Tri(startSide Mod 3 + 1, curTriNum)), Z(Tri(startSide Mod 3 + 1, curTriNum)), curX, curY)
                             End If
 
-                            prevX = firstX : prevY = firstY
                             firstX = curX : firstY = curY : firstZ = curZ
-                            lastDist = 0 : reversed = 0
+                            reversed = 0
                             Do While (nextNode > 0 Or nextSide > 0) And curTriNum > 0
                                 doneTri(curTriNum) = True
                                 If nextSide > 0 And nextSide <= 3 Then
@@ -507,7 +498,6 @@ trap:
                                         ' The way back can only close where the first way
                                         ' stopped, so that point becomes the one to close on.
                                         firstX = nextX : firstY = nextY
-                                        lastDist = 0
                                     End If
                                 End If
                             Loop
@@ -518,7 +508,6 @@ trap:
                 End If
             Next n
             levelToContour = levelToContour + interval
-            finished = True
         Loop
         ContourPen.Dispose()
         Exit Sub
@@ -650,11 +639,10 @@ trap:
     Function FNdistance(ByVal XO As Double, ByVal YO As Double,
         ByVal X As Double, ByVal Y As Double) As Double
         'distance between two points
-        Dim xxx, y1, tt As Double
-        xxx = X - XO
-        y1 = Y - YO
-        tt = Sqrt(xxx * xxx + y1 * y1)
-        FNdistance = tt
+        Dim dX, dY As Double
+        dX = X - XO
+        dY = Y - YO
+        FNdistance = Sqrt(dX * dX + dY * dY)
     End Function
     ''' <summary>
     ''' The tolerance is an absolute 0.001, and the result is -1 or 0.
@@ -706,8 +694,8 @@ trap:
         ' commonpt 3  & 4 are the newly formed share nodes (3=triangle A
         '             node, 4 = triangleB node) for in between triangles
         ' These are returned upon completion for re-writing of triangles
-        Dim AdjA, AdjB, tb, ta, a, b, e, c, f As Long
-        Dim node(2), x1, y1, X2, Y2, X3, Y3, xx, yy As Double
+        Dim tb, ta, a, b, e, c, f As Long
+        Dim x1, y1, X2, Y2, X3, Y3, xx, yy As Double
         Dim nextt, next2 As Integer
         a = 0
         ta = OKonly
@@ -723,7 +711,7 @@ trap:
             tb = tb + 1
             If adj(tb, TriangleB) = TriangleA Then b = tb
         Loop
-        Dim x5, y5, x6, y6 As Double, n1, n2, n3, n4, n5, n6, n7, n8, n9 As Long
+        Dim x5, y5 As Double, n1, n2, n3, n4, n5, n6, n7, n8, n9 As Long
         'swaping triangles
         Dim next3 As Integer = (b Mod 3) + 1
         Dim next4 As Integer = (next3 Mod 3) + 1
@@ -824,7 +812,7 @@ trap:
 
         'to find if a point "	ix, iy	" is within the box formed by the
         'x, y coordinates of the two points (fx1, fy1 and fx2, fy2)
-        Dim temp As Double, xlo As Double, xhi As Double
+        Dim xlo As Double, xhi As Double
         Dim ylo As Double, yhi As Double
         Try
             If fx1 > fx2 Then
@@ -985,7 +973,7 @@ trap:
         'to find if a point "	ix, iy	" is within the box formed by the
         'x, y coordinates of the two points (fx1, fy1 and fx2, fy2)
 
-        Dim temp As Double, xlo As Double, xhi As Double, R As Short
+        Dim xlo As Double, xhi As Double, R As Short
         Dim ylo As Double, yhi As Double
 
         If fx1 > fx2 Then
@@ -1061,65 +1049,64 @@ trap:
         'bearing and distance are used to  calculate the shift in
         'the easting and northing.  This shift is then added to
         'the base easting and northing.
-        Dim E, n, Dist1 As Double
-        Dist1 = dist
+        Dim E, n As Double
         If zeroAxis = ZERO_Y Then
             If angleDirection = AD_CLOCK Then
                 If brg = (PI / 2) Then
-                    E = Dist1
+                    E = dist
                 ElseIf brg = (3 * PI / 2) Then
-                    E = -Dist1
+                    E = -dist
                 Else
-                    E = Sin(brg) * Dist1
+                    E = Sin(brg) * dist
                 End If
                 'to cope with imprecision problem
                 If brg = 0 Then
-                    n = (Dist1)
+                    n = dist
                 ElseIf brg = PI Then
-                    n = -Dist1
+                    n = -dist
                 Else
-                    n = Cos(brg) * Dist1
+                    n = Cos(brg) * dist
                 End If
             Else
                 If brg = (PI / 2) Then
-                    E = -Dist1
+                    E = -dist
                 ElseIf brg = (3 * PI / 2) Then
-                    E = Dist1
+                    E = dist
                 Else
-                    E = -Sin(brg) * Dist1
+                    E = -Sin(brg) * dist
                 End If
                 'to cope with imprecision problem
                 If brg = 0 Then
-                    n = Dist1
+                    n = dist
                 ElseIf brg = PI Then
-                    n = -Dist1
+                    n = -dist
                 Else
-                    n = Cos(brg) * Dist1
+                    n = Cos(brg) * dist
                 End If
             End If
         Else 'angles set off x axis
             If angleDirection = AD_CLOCK Then
                 If brg = 0 Then
-                    E = Dist1
+                    E = dist
                 ElseIf brg = PI Then
-                    E = -Dist1
+                    E = -dist
                 Else
-                    E = Cos(brg) * Dist1
+                    E = Cos(brg) * dist
                 End If
                 If brg = (PI / 2) Then
-                    n = -Dist1
+                    n = -dist
                 ElseIf brg = (3 * PI / 2) Then
-                    n = Dist1
+                    n = dist
                 Else
-                    n = -Sin(brg) * Dist1
+                    n = -Sin(brg) * dist
                 End If
             Else
-                If brg = (0) Then E = Dist1 _
-                Else If (brg = PI) Then E = -Dist1 _
-                Else E = CType(Cos(brg) * Dist1, Double)
-                If (brg = (PI / 2)) Then n = Dist1 _
-                Else If (brg = (3 * PI / 2)) Then n = -Dist1 _
-                Else n = CType(Sin(brg) * Dist1, Double)
+                If brg = (0) Then E = dist _
+                Else If (brg = PI) Then E = -dist _
+                Else E = Cos(brg) * dist
+                If (brg = (PI / 2)) Then n = dist _
+                Else If (brg = (3 * PI / 2)) Then n = -dist _
+                Else n = Sin(brg) * dist
             End If
         End If
         easta = east + E
@@ -1177,9 +1164,8 @@ trap:
         ByVal X2 As Double, ByVal Y2 As Double) As Boolean
         'does the line intersect a side of the triangle
         ' or lie within the triangle?
-        Dim XC, YC, yc1, min_x, max_x As Double
-        Dim min_y, max_y, bearin2, Dist2 As Double
-        Dim bearin3, dist3 As Double, dist1 As Double, brg1 As Double
+        Dim XC, YC, min_x, max_x As Double
+        Dim min_y, max_y As Double
         'establish extremes
         min_x = min(X1, X2) : max_x = max(X1, X2)
         min_y = min(Y1, Y2) : max_y = max(Y1, Y2)
@@ -1238,7 +1224,7 @@ trap:
     ''' interior lies left of its sides, and outside one wound the other way.
     ''' </summary>
     Function FNInTriangle(ByVal TX1 As Double, ByVal TY1 As Double, ByVal TX2 As Double, ByVal TY2 As Double, ByVal TX3 As Double, ByVal TY3 As Double, ByVal X As Double, ByVal Y As Double) As Short
-        Dim A, B, C As Short, TEMP As Short
+        Dim A, B, C As Short
         A = FNrightOf(TX1, TY1, TX2, TY2, X, Y)
         B = FNrightOf(TX2, TY2, TX3, TY3, X, Y)
         C = FNrightOf(TX3, TY3, TX1, TY1, X, Y)
@@ -1257,9 +1243,8 @@ trap:
     ''' than 0.001 count as parallel and return 1E+20 for both coordinates.
     ''' </summary>
     Function intersectTwoBrgLines(ByVal Eocc As Double, ByVal Nocc As Double, ByVal brg As Double, ByVal Eocc2 As Double, ByVal Nocc2 As Double, ByVal Brg2 As Double, ByRef IPX As Double, ByRef IPY As Double) As Short
-        Dim r As Double
         'intersection of two lines each given by a point and a bearing
-        Dim intt, Siny, eee, yd, R1, R2 As Double
+        Dim intt, eee As Double
         'calculate the intercept
         If Not FNequals(Tan(brg), Tan(Brg2)) Then
             eee = Eocc2 - Eocc - (Nocc2 - Nocc) * Tan(Brg2)
