@@ -298,12 +298,8 @@ Public Class TriEdit
         pX1 = P(0).X            'pic x
         pY1 = P(0).Y
 
-        Dim X As Double
-        Dim Y As Double
         If trans IsNot Nothing Then                    'draw cursor pos
             trans.TransformPoints(P)                                   'transform the point pixels to grid units to get x,y
-            X = P(0).X
-            Y = P(0).Y
             End_X = P(0).X
             End_Y = P(0).Y
             ' Coordinates are reported with three decimals, e.g. 1234.5 becomes "1234.500".
@@ -327,8 +323,6 @@ Public Class TriEdit
                 ' become 5..95.
                 Dim midX As Double = minDrawX + ((maxDrawX - minDrawX) / 2)
                 Dim midY As Double = minDrawY + ((maxDrawY - minDrawY) / 2)
-                Dim dX As Double = 0
-                Dim dY As Double = 0
                 Dim drawScale As Double
                 If pY1 > realtimeY Then
                     drawScale = 0.9
@@ -368,16 +362,11 @@ Public Class TriEdit
                 dX = -(End_X - Start_X)     ' current point - mouse down point
                 dY = -(End_Y - Start_Y)
 
-                Dim oX1 As Double = minDrawX
-                Dim oY1 As Double = maxDrawY        'current extent of image model coords
-                Dim oX2 As Double = maxDrawX
-                Dim oY2 As Double = minDrawY
-
                 ' Both edges move by the same amount, so width, height and scale stay the same.
-                minDrawX = oX1 + dX       ' so we + both hals by the same value to keep the final scale of the image the same
-                maxDrawX = oX2 + dX         'just move it
-                minDrawY = oY2 + dY
-                maxDrawY = oY1 + dY
+                minDrawX = minDrawX + dX
+                maxDrawX = maxDrawX + dX
+                minDrawY = minDrawY + dY
+                maxDrawY = maxDrawY + dY
                 Me.ReDrawVol()              'redraw the image
             End If
 
