@@ -12,7 +12,6 @@ Module ERRORS
 
 		Dim MessageBoxTitle As String = ""
         Dim MsgBoxStyle As MsgBoxStyle
-        Dim interror As Integer
         Dim FlagString As String = ""
 		Dim dummy As String = ""
 		Dim sRet As MsgBoxResult
@@ -20,7 +19,6 @@ Module ERRORS
 		' Negative error numbers skip the dialog and fall through to the 0 return.
 		If Err.Number > 0 Then
 			Beep()
-			interror = 0
 			' Nothing compares as 0 here, so this tests for an empty or Nothing routine name.
 			If Len(thisRoutine) = Nothing Then
 				MessageBoxTitle = "Error in unidentified routine."
@@ -45,7 +43,6 @@ Module ERRORS
 				Case 3, 9, 10, 13, 16, 17, 19, 20, 28, 35, 48, 51, 52, 54, 55, 59, 63, 67
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_Standard
-					interror = -1
 				Case 5
 					' AbortRetryIgnore (2) combined with Critical Or Question, which gives 48, the
 					' Exclamation icon.
@@ -103,68 +100,54 @@ Module ERRORS
 				Case 280 To 297
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_DDL
-					interror = -1
 				Case 320
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
 					dummy = FlagString & My.Resources.Error_Const_Error_320
 				Case 321
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_321
-					interror = -1
 				Case 340, 341, 343, 344
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_340
-					interror = -1
 				Case 342, 345
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_342
-					interror = -1
 				Case 360
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_360
-					interror = -1
 				Case 361, 362
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_361
-					interror = -1
 				Case 364
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_364
-					interror = -1
 				Case 363
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_363
-					interror = -1
 				Case 380, 381, 385
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_380
-					interror = -1
 				Case 382, 383, 386, 387, 388
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_382
-					interror = -1
 				Case 384
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
 					dummy = FlagString & My.Resources.Error_Const_Error_384
 				Case 400
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_400
-					interror = -1
 				Case 401, 402
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
 					dummy = FlagString & My.Resources.Error_Const_Error_401
 				Case 420 To 425
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_420
-					interror = -1
 				Case 430, 431
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_430
-					interror = -1
 				Case 460, 461
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_460
-					interror = -1
 				Case 480, 481
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
 					dummy = FlagString & My.Resources.Error_Const_Error_480
@@ -177,80 +160,61 @@ Module ERRORS
 				Case 30000, 30001
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30000
-					interror = -1
 				Case 30002, 30009, 30010
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30002
-					interror = -1
 				Case 30003
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30003
-					interror = -1
 				Case 30004, 30005
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30004
-					interror = -1
 				Case 30011
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_30011
-					interror = -1
 				Case 30008
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30008
-					interror = -1
 				Case 30013, 30014
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30013
-					interror = -1
 				Case 30015
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_30015
-					interror = -1
 				Case 31645, 31647, 31648, 31656, 31657, 31658, 31660
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_31645
-					interror = -1
 				Case 31646, 31649, 31650, 31651, 31652, 31653, 31654, 31655
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_31646
-					interror = -1
 				Case 31659
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_31659
-					interror = -1
 				Case 28665, 32765
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_28665
-					interror = -1
 				Case 32755
 					' self imposed cancel error
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					dummy = FlagString & My.Resources.Error_Const_Error_32755
-					interror = -1
 				Case 20478, 28661, 28662, 28666, 28667, 28668, 28670, 28671, 32751, 32752, 32757, 32758, 32759, 32760, 32761
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_20478
-					interror = -1
 				Case 28669
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_28669
-					interror = -1
 				Case 28664
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_28664
-					interror = -1
 				Case 28663
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_28663
-					interror = -1
 				Case 28660
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_28660
-					interror = -1
 				Case 24574
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_24574
-					interror = -1
 				Case 20477
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_20477
@@ -259,7 +223,6 @@ Module ERRORS
 				Case Else
 					MsgBoxStyle = MsgBoxStyle.Critical
 					dummy = FlagString & My.Resources.Error_Const_Error_Else
-					interror = -1
 			End Select
 			sRet = MsgBox(dummy, MsgBoxStyle, MessageBoxTitle)
 			If sRet <> MsgBoxResult.Retry And sRet <> MsgBoxResult.Ignore Then sRet = MsgBoxResult.Cancel
