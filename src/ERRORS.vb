@@ -13,7 +13,7 @@ Module ERRORS
 		Dim MessageBoxTitle As String = ""
         Dim MsgBoxStyle As MsgBoxStyle
         Dim FlagString As String = ""
-		Dim dummy As String = ""
+		Dim MessageText As String = ""
 		Dim sRet As MsgBoxResult
 
 		' Negative error numbers skip the dialog and fall through to the 0 return.
@@ -42,189 +42,189 @@ Module ERRORS
 			Select Case Err.Number
 				Case 3, 9, 10, 13, 16, 17, 19, 20, 28, 35, 48, 51, 52, 54, 55, 59, 63, 67
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_Standard
+					MessageText = FlagString & My.Resources.Error_Const_Error_Standard
 				Case 5
 					' AbortRetryIgnore (2) combined with Critical Or Question, which gives 48, the
 					' Exclamation icon.
 					MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_5
+					MessageText = FlagString & My.Resources.Error_Const_Error_5
 				Case 6
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_6
+					MessageText = FlagString & My.Resources.Error_Const_Error_6
 				Case 7
 					MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_7
+					MessageText = FlagString & My.Resources.Error_Const_Error_7
 				Case 11
 					' OkCancel (1) Or YesNo (4) gives 5, the RetryCancel value, so these dialogs
 					' show Retry and Cancel. Critical (16) Or Question (32) gives 48, which is the
 					' Exclamation icon value.
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_11
+					MessageText = FlagString & My.Resources.Error_Const_Error_11
 				Case 14
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_14
+					MessageText = FlagString & My.Resources.Error_Const_Error_14
 				Case 53
 					MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_53
+					MessageText = FlagString & My.Resources.Error_Const_Error_53
 				Case 57
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_57
+					MessageText = FlagString & My.Resources.Error_Const_Error_57
 				Case 58
 					MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_58
+					MessageText = FlagString & My.Resources.Error_Const_Error_58
 				Case 61
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_61
+					MessageText = FlagString & My.Resources.Error_Const_Error_61
 				Case 62
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_62
+					MessageText = FlagString & My.Resources.Error_Const_Error_62
 				Case 64
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_64
+					MessageText = FlagString & My.Resources.Error_Const_Error_64
 				Case 68
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_68
+					MessageText = FlagString & My.Resources.Error_Const_Error_68
 				Case 70
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_70
+					MessageText = FlagString & My.Resources.Error_Const_Error_70
 				Case 71
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_71
+					MessageText = FlagString & My.Resources.Error_Const_Error_71
 				Case 74
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_74
+					MessageText = FlagString & My.Resources.Error_Const_Error_74
 				Case 75, 76
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_75
+					MessageText = FlagString & My.Resources.Error_Const_Error_75
 				' The range is inclusive at both ends.
 				Case 280 To 297
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_DDL
+					MessageText = FlagString & My.Resources.Error_Const_Error_DDL
 				Case 320
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_320
+					MessageText = FlagString & My.Resources.Error_Const_Error_320
 				Case 321
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_321
+					MessageText = FlagString & My.Resources.Error_Const_Error_321
 				Case 340, 341, 343, 344
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_340
+					MessageText = FlagString & My.Resources.Error_Const_Error_340
 				Case 342, 345
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_342
+					MessageText = FlagString & My.Resources.Error_Const_Error_342
 				Case 360
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_360
+					MessageText = FlagString & My.Resources.Error_Const_Error_360
 				Case 361, 362
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_361
+					MessageText = FlagString & My.Resources.Error_Const_Error_361
 				Case 364
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_364
+					MessageText = FlagString & My.Resources.Error_Const_Error_364
 				Case 363
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_363
+					MessageText = FlagString & My.Resources.Error_Const_Error_363
 				Case 380, 381, 385
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_380
+					MessageText = FlagString & My.Resources.Error_Const_Error_380
 				Case 382, 383, 386, 387, 388
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_382
+					MessageText = FlagString & My.Resources.Error_Const_Error_382
 				Case 384
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_384
+					MessageText = FlagString & My.Resources.Error_Const_Error_384
 				Case 400
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_400
+					MessageText = FlagString & My.Resources.Error_Const_Error_400
 				Case 401, 402
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_401
+					MessageText = FlagString & My.Resources.Error_Const_Error_401
 				Case 420 To 425
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_420
+					MessageText = FlagString & My.Resources.Error_Const_Error_420
 				Case 430, 431
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_430
+					MessageText = FlagString & My.Resources.Error_Const_Error_430
 				Case 460, 461
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_460
+					MessageText = FlagString & My.Resources.Error_Const_Error_460
 				Case 480, 481
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_480
+					MessageText = FlagString & My.Resources.Error_Const_Error_480
 				Case 482
 					MsgBoxStyle = MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_482
+					MessageText = FlagString & My.Resources.Error_Const_Error_482
 				Case 520, 521
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question
-					dummy = FlagString & My.Resources.Error_Const_Error_520
+					MessageText = FlagString & My.Resources.Error_Const_Error_520
 				Case 30000, 30001
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30000
+					MessageText = FlagString & My.Resources.Error_Const_Error_30000
 				Case 30002, 30009, 30010
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30002
+					MessageText = FlagString & My.Resources.Error_Const_Error_30002
 				Case 30003
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30003
+					MessageText = FlagString & My.Resources.Error_Const_Error_30003
 				Case 30004, 30005
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30004
+					MessageText = FlagString & My.Resources.Error_Const_Error_30004
 				Case 30011
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_30011
+					MessageText = FlagString & My.Resources.Error_Const_Error_30011
 				Case 30008
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30008
+					MessageText = FlagString & My.Resources.Error_Const_Error_30008
 				Case 30013, 30014
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30013
+					MessageText = FlagString & My.Resources.Error_Const_Error_30013
 				Case 30015
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_30015
+					MessageText = FlagString & My.Resources.Error_Const_Error_30015
 				Case 31645, 31647, 31648, 31656, 31657, 31658, 31660
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_31645
+					MessageText = FlagString & My.Resources.Error_Const_Error_31645
 				Case 31646, 31649, 31650, 31651, 31652, 31653, 31654, 31655
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_31646
+					MessageText = FlagString & My.Resources.Error_Const_Error_31646
 				Case 31659
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_31659
+					MessageText = FlagString & My.Resources.Error_Const_Error_31659
 				Case 28665, 32765
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_28665
+					MessageText = FlagString & My.Resources.Error_Const_Error_28665
 				Case 32755
 					' self imposed cancel error
 					MsgBoxStyle = MsgBoxStyle.Exclamation
-					dummy = FlagString & My.Resources.Error_Const_Error_32755
+					MessageText = FlagString & My.Resources.Error_Const_Error_32755
 				Case 20478, 28661, 28662, 28666, 28667, 28668, 28670, 28671, 32751, 32752, 32757, 32758, 32759, 32760, 32761
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_20478
+					MessageText = FlagString & My.Resources.Error_Const_Error_20478
 				Case 28669
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_28669
+					MessageText = FlagString & My.Resources.Error_Const_Error_28669
 				Case 28664
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_28664
+					MessageText = FlagString & My.Resources.Error_Const_Error_28664
 				Case 28663
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_28663
+					MessageText = FlagString & My.Resources.Error_Const_Error_28663
 				Case 28660
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_28660
+					MessageText = FlagString & My.Resources.Error_Const_Error_28660
 				Case 24574
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_24574
+					MessageText = FlagString & My.Resources.Error_Const_Error_24574
 				Case 20477
 					MsgBoxStyle = MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_20477
+					MessageText = FlagString & My.Resources.Error_Const_Error_20477
 					'***NOTE:  If you want to include other VB errors that won't cause the
 					' app to halt, then just put Case statements with MsgBoxStyle.OkOnly
 				Case Else
 					MsgBoxStyle = MsgBoxStyle.Critical
-					dummy = FlagString & My.Resources.Error_Const_Error_Else
+					MessageText = FlagString & My.Resources.Error_Const_Error_Else
 			End Select
-			sRet = MsgBox(dummy, MsgBoxStyle, MessageBoxTitle)
+			sRet = MsgBox(MessageText, MsgBoxStyle, MessageBoxTitle)
 			If sRet <> MsgBoxResult.Retry And sRet <> MsgBoxResult.Ignore Then sRet = MsgBoxResult.Cancel
 			' Return codes are 0 for Retry and 1 for Ignore, as in fileerrors, and 2 for Cancel,
 			' Abort or any other answer, such as OK.
@@ -279,7 +279,7 @@ Module ERRORS
 	''' </summary>
 	Public Function fileerrors(ByVal errval As ErrObject, ByVal FilE As String, ByVal thisRoutine As String) As Integer
 
-		Dim dummy As String = ""
+		Dim MessageText As String = ""
 		Dim MessageBoxTitle As String = ""
 		' 33 is Question (32) plus OkCancel (1). Adding 4 below gives 37, which is Question plus
 		' RetryCancel (5), so those errors offer Retry instead of OK.
@@ -288,31 +288,31 @@ Module ERRORS
 
 		Select Case errval.Number
 			Case 68		'Device Unavailable
-				dummy = "Device unavailable."
+				MessageText = "Device unavailable."
 				MsgBoxStyle += 4S
 			Case 71		'Drive Not Ready
-				dummy = "Drive not ready: insert disc in drive and close door."
+				MessageText = "Drive not ready: insert disc in drive and close door."
 				MsgBoxStyle += 4S
 			Case 57		'Device I/O Error
-				dummy = "Internal disc error."
+				MessageText = "Internal disc error."
 				MsgBoxStyle += 4S
 			Case 61		'Disk Full
-				dummy = "Disc is full."
+				MessageText = "Disc is full."
 			Case 52, 64		'Bad File Name Or Number, Bad File Name
-				dummy = "Illegal filename."
+				MessageText = "Illegal filename."
 			Case 76		'Path Not Found
-				dummy = "Path does not exist."
+				MessageText = "Path does not exist."
 			Case 54		'Bad File Mode
-				dummy = "Cannot open file for type of access specified."
+				MessageText = "Cannot open file for type of access specified."
 			Case 55		' File Already Open
-				dummy = "File already open."
+				MessageText = "File already open."
 			Case 62		' Input Past End Of File
-				dummy = "Attempt made to read past end of file."
+				MessageText = "Attempt made to read past end of file."
 			Case 53		 ' File not found
-				dummy = "File does not exist."
+				MessageText = "File does not exist."
 				MsgBoxStyle += 4S
 			Case 75		' Path/File access error
-				dummy = "File access error (possibly a network error)."
+				MessageText = "File access error (possibly a network error)."
 				MsgBoxStyle += 4S
 			Case Else
 				' globalErrortrap reads the global Err object, not errval. The two only agree when
@@ -322,7 +322,7 @@ Module ERRORS
 		End Select
 		' Only a name starting with lower-case "a:" is matched by this comparison.
 		If Microsoft.VisualBasic.Left$(FilE, 2) = "a:" Then
-			dummy = dummy & vbCrLf & "There may be a problem with the disc you are using."
+			MessageText = MessageText & vbCrLf & "There may be a problem with the disc you are using."
 		End If
 		' An empty routine name leaves no prefix, so the title begins with the file part.
 		If Len(thisRoutine) > 0 Then MessageBoxTitle = thisRoutine & ": "
@@ -333,7 +333,7 @@ Module ERRORS
 			MessageBoxTitle = MessageBoxTitle & "File Error in " & FilE
 		End If
 
-		sRet = CType(MsgBox(dummy, _
+		sRet = CType(MsgBox(MessageText, _
 		 MsgBoxStyle, _
 		 MessageBoxTitle), MsgBoxResult)
 		Select Case sRet
