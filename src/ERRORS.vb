@@ -19,8 +19,8 @@ Module ERRORS
 		' Negative error numbers skip the dialog and fall through to the 0 return.
 		If Err.Number > 0 Then
 			Beep()
-			' Nothing compares as 0 here, so this tests for an empty or Nothing routine name.
-			If Len(thisRoutine) = Nothing Then
+			' Len gives 0 for an empty or Nothing routine name.
+			If Len(thisRoutine) = 0 Then
 				MessageBoxTitle = "Error in unidentified routine."
 			Else
 				MessageBoxTitle = "Error in " & thisRoutine
@@ -193,7 +193,7 @@ Module ERRORS
 				Case 28665, 32765
 					MsgBoxStyle = MsgBoxStyle.Critical
 					MessageText = FlagString & My.Resources.Error_Const_Error_28665
-				Case 32755
+				Case Gen_Error_Const.G_CANCEL_ERROR
 					' self imposed cancel error
 					MsgBoxStyle = MsgBoxStyle.Exclamation
 					MessageText = FlagString & My.Resources.Error_Const_Error_32755
@@ -241,7 +241,7 @@ Module ERRORS
 	End Function
 
 	''' <summary>
-	''' G_CANCEL_ERROR must stay equal to the Case 32755 branch in globalErrortrap. 407 and 33000
+	''' G_CANCEL_ERROR has its own branch in globalErrortrap. 407 and 33000
 	''' have no branch of their own and reach Case Else there. 387 shares the Case 382 message.
 	''' </summary>
 	Enum Gen_Error_Const
@@ -326,16 +326,16 @@ Module ERRORS
 		End If
 		' An empty routine name leaves no prefix, so the title begins with the file part.
 		If Len(thisRoutine) > 0 Then MessageBoxTitle = thisRoutine & ": "
-		' Nothing compares as 0, so an empty or Nothing file name gives the generic title.
-		If Len(FilE) = Nothing Then
+		' An empty or Nothing file name gives the generic title.
+		If Len(FilE) = 0 Then
 			MessageBoxTitle = MessageBoxTitle & "Unidentified File Error"
 		Else
 			MessageBoxTitle = MessageBoxTitle & "File Error in " & FilE
 		End If
 
-		sRet = CType(MsgBox(MessageText, _
+		sRet = MsgBox(MessageText, _
 		 MsgBoxStyle, _
-		 MessageBoxTitle), MsgBoxResult)
+		 MessageBoxTitle)
 		Select Case sRet
 
 			Case MsgBoxResult.Ok, MsgBoxResult.Retry
