@@ -195,11 +195,11 @@ Public Class TriEdit
 
 
             If Extents Then
-                minDrawX = 1.0E+38
-                minDrawY = 1.0E+38
-                maxDrawX = -1.0E+38
-                maxDrawY = -1.0E+38
-                ' The coordinate arrays start at index 1. The ±1E+38 starting values are replaced
+                minDrawX = infinity
+                minDrawY = infinity
+                maxDrawX = minus_infinity
+                maxDrawY = minus_infinity
+                ' The coordinate arrays start at index 1. The infinity starting values are replaced
                 ' by the first coordinate.
                 For i = 1 To model.numCoords            'get drawing extents
                     If model.X(i) < minDrawX Then minDrawX = model.X(i)
