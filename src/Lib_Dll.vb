@@ -1207,9 +1207,9 @@ trap:
         Call RPC(ZERO_Y, AD_CLOCK, X3, Y3, x4, y4, brg2, dist2)
         r = intersectTwoBrgLines(X1, Y1, brg1, X3, Y3, brg2, IPX, IPY)
         If r Then    'if ok
-            ' AD_CLOCK is nonzero, so both boxes are widened by 0.0009.
-            If FNinBox(X1, Y1, X2, Y2, IPX, IPY, AD_CLOCK) _
-            And FNinBox(X3, Y3, x4, y4, IPX, IPY, AD_CLOCK) Then
+            ' True widens both boxes by 0.0009.
+            If FNinBox(X1, Y1, X2, Y2, IPX, IPY, True) _
+            And FNinBox(X3, Y3, x4, y4, IPX, IPY, True) Then
                 IntersectTwoCoordLines = True
             Else
                 IntersectTwoCoordLines = False
