@@ -150,18 +150,16 @@ trap:
         Try
             ' Any nonzero fillIt fills. The fill is drawn first so the outline goes over it.
             If fillIt <> OKonly Then
-                If fillIt <> OKonly Then
-                    ' Point takes Integer coordinates, so the filled corners are rounded to whole
-                    ' units, while the outline uses the Single values.
-                    Dim p1 As New Point(X1, Y1)
-                    Dim p2 As New Point(X2, Y2)
-                    Dim p3 As New Point(X3, Y3)
-                    Dim TrianglePoints() As Point = {p1, p2, p3}
-                    Dim drFillMode As Drawing2D.FillMode = Drawing2D.FillMode.Winding
-                    Dim drGradientBrush As New SolidBrush(fillColour)
-                    gr.FillPolygon(drGradientBrush, TrianglePoints, drFillMode)
-                    drGradientBrush.Dispose()
-                End If
+                ' Point takes Integer coordinates, so the filled corners are rounded to whole
+                ' units, while the outline uses the Single values.
+                Dim p1 As New Point(X1, Y1)
+                Dim p2 As New Point(X2, Y2)
+                Dim p3 As New Point(X3, Y3)
+                Dim TrianglePoints() As Point = {p1, p2, p3}
+                Dim drFillMode As Drawing2D.FillMode = Drawing2D.FillMode.Winding
+                Dim fillBrush As New SolidBrush(fillColour)
+                gr.FillPolygon(fillBrush, TrianglePoints, drFillMode)
+                fillBrush.Dispose()
             End If
             gr.DrawLine(myPen, CSng(X1), CSng(Y1), CSng(X2), CSng(Y2))
             gr.DrawLine(myPen, CSng(X2), CSng(Y2), CSng(X3), CSng(Y3))
