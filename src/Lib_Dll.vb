@@ -1236,20 +1236,20 @@ trap:
     End Function
     ''' <summary>
     ''' Tan(brg) is read as the easting change per unit of northing, which is the ZERO_Y, AD_CLOCK
-    ''' convention. eee is the northing offset of the crossing from the first point, found by
-    ''' equating the eastings of both lines at that northing. Bearings whose tangents differ by less
-    ''' than 0.001 count as parallel and return 1E+20 for both coordinates.
+    ''' convention. northOffset is the northing offset of the crossing from the first point, found
+    ''' by equating the eastings of both lines at that northing. Bearings whose tangents differ by
+    ''' less than 0.001 count as parallel and return 1E+20 for both coordinates.
     ''' </summary>
     Function intersectTwoBrgLines(ByVal Eocc As Double, ByVal Nocc As Double, ByVal brg As Double, ByVal Eocc2 As Double, ByVal Nocc2 As Double, ByVal Brg2 As Double, ByRef IPX As Double, ByRef IPY As Double) As Short
         'intersection of two lines each given by a point and a bearing
-        Dim intt, eee As Double
+        Dim eastOffset, northOffset As Double
         'calculate the intercept
         If Not FNequals(Tan(brg), Tan(Brg2)) Then
-            eee = Eocc2 - Eocc - (Nocc2 - Nocc) * Tan(Brg2)
-            eee = eee / (Tan(brg) - Tan(Brg2))
-            intt = eee * Tan(brg)
-            IPX = intt + Eocc
-            IPY = eee + Nocc
+            northOffset = Eocc2 - Eocc - (Nocc2 - Nocc) * Tan(Brg2)
+            northOffset = northOffset / (Tan(brg) - Tan(Brg2))
+            eastOffset = northOffset * Tan(brg)
+            IPX = eastOffset + Eocc
+            IPY = northOffset + Nocc
             intersectTwoBrgLines = True
         Else
             'not able to be calculated - the lines are parallel
