@@ -359,15 +359,15 @@ trap:
                                             ' that is not contoured.
                                             AdjTri = Adj(nextSide, curTriNum)
                                             If AdjTri = 0 Then
-                                                curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0 : nextSide = 0
+                                                curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0
                                             ElseIf Not Con(AdjTri) Then
-                                                curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0 : nextSide = 0
+                                                curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0
                                             Else
                                                 ' vertexNo receives the side of AdjTri that faces
                                                 ' curTriNum.
                                                 findSide32(Adj, AdjTri, curTriNum, vertexNo, notAdj)
                                                 If notAdj Then
-                                                    curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0 : nextSide = 0
+                                                    curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0
                                                 Else
                                                     curTriNum = AdjTri
                                                     result = contourGoesThroughTriangle(Z(Tri(1, curTriNum)), Z(Tri(2, curTriNum)), Z(Tri(3, curTriNum)), levelToContour, onNode(1), onNode(2), onNode(3), onSide(1), onSide(2), onSide(3))
@@ -399,7 +399,7 @@ trap:
                                                             Loop
                                                         End If
                                                     Else
-                                                        curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0 : nextSide = 0
+                                                        curTriNum = 0 : nextSide = 0 : nextNode = 0 : sideIndex = 0
                                                     End If
                                                 End If
                                             End If
