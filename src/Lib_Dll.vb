@@ -90,7 +90,7 @@ Module Lib_Dll
         DB_MaxY = top + marginSize
         gr.ResetTransform()
         'scale drawing to drawing area
-        Dim DAscale, scaleWidth, scalely As Single, Scale As Single
+        Dim scaleWidth, scalely As Single, Scale As Single
         scaleWidth = pic.Width / (DB_MaxX - DB_MinX)
         scalely = pic.height / (DB_MaxY - DB_MinY)
         ' The smaller factor is used so the whole padded extent fits. An 800 by 600 pixel area
@@ -115,9 +115,8 @@ Module Lib_Dll
         'to centre drawing in drawing area
         xmid = pic.Width / 2
         ymid = pic.Height / 2
-        Dim p(0) As PointF, pt As PointF, worldXmid, worldYmid As Single
-        pt = New PointF(xmid, ymid)
-        p(0) = pt
+        Dim p(0) As PointF, worldXmid, worldYmid As Single
+        p(0) = New PointF(xmid, ymid)
         worldXmid = DB_MinX + Abs((DB_MaxX - DB_MinX) / 2)
         worldYmid = DB_MinY + Abs((DB_MaxY - DB_MinY) / 2)
         picTransformation.TransformPoints(p)
